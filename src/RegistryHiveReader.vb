@@ -1,0 +1,3 @@
+Public Class RegistryHiveReader
+
+End Class
