@@ -187,10 +187,7 @@ Private Sub InitializeComponent()
         Me.ToolStrip2.AccessibleName = Nothing
         resources.ApplyResources(Me.ToolStrip2, "ToolStrip2")
         Me.ToolStrip2.BackgroundImage = Nothing
-        Me.ErrorProvider1.SetError(Me.ToolStrip2, resources.GetString("ToolStrip2.Error"))
         Me.ToolStrip2.Font = Nothing
-        Me.ErrorProvider1.SetIconAlignment(Me.ToolStrip2, CType(resources.GetObject("ToolStrip2.IconAlignment"), System.Windows.Forms.ErrorIconAlignment))
-        Me.ErrorProvider1.SetIconPadding(Me.ToolStrip2, CType(resources.GetObject("ToolStrip2.IconPadding"), Integer))
         Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbtnSave, Me.tsbtnPrint, Me.tsbtnOpenHive, Me.tsbtnCloseHive, Me.tsbtnBackupDrive, Me.ToolStripSeparator4, Me.ToolStripLabel1, Me.tscmbLanguageSelection})
         Me.ToolStrip2.Name = "ToolStrip2"
         '
@@ -273,10 +270,7 @@ Private Sub InitializeComponent()
         Me.ToolStrip1.AccessibleName = Nothing
         resources.ApplyResources(Me.ToolStrip1, "ToolStrip1")
         Me.ToolStrip1.BackgroundImage = Nothing
-        Me.ErrorProvider1.SetError(Me.ToolStrip1, resources.GetString("ToolStrip1.Error"))
         Me.ToolStrip1.Font = Nothing
-        Me.ErrorProvider1.SetIconAlignment(Me.ToolStrip1, CType(resources.GetObject("ToolStrip1.IconAlignment"), System.Windows.Forms.ErrorIconAlignment))
-        Me.ErrorProvider1.SetIconPadding(Me.ToolStrip1, CType(resources.GetObject("ToolStrip1.IconPadding"), Integer))
         Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel2, Me.tscmbProductSelection, Me.ToolStripSeparator1, Me.ToolStripDropDownButton1, Me.HelpToolStripButton})
         Me.ToolStrip1.Name = "ToolStrip1"
         '
@@ -392,10 +386,7 @@ Private Sub InitializeComponent()
         Me.ToolStrip3.AccessibleName = Nothing
         resources.ApplyResources(Me.ToolStrip3, "ToolStrip3")
         Me.ToolStrip3.BackgroundImage = Nothing
-        Me.ErrorProvider1.SetError(Me.ToolStrip3, resources.GetString("ToolStrip3.Error"))
         Me.ToolStrip3.Font = Nothing
-        Me.ErrorProvider1.SetIconAlignment(Me.ToolStrip3, CType(resources.GetObject("ToolStrip3.IconAlignment"), System.Windows.Forms.ErrorIconAlignment))
-        Me.ErrorProvider1.SetIconPadding(Me.ToolStrip3, CType(resources.GetObject("ToolStrip3.IconPadding"), Integer))
         Me.ToolStrip3.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripDropDownButton2, Me.tslblLogin, Me.tstxtLogin, Me.tslblPassword, Me.tstxtPassword, Me.ToolStripSeparator2, Me.tscmbRemoteMachine})
         Me.ToolStrip3.Name = "ToolStrip3"
         '
@@ -440,6 +431,8 @@ Private Sub InitializeComponent()
         Me.tstxtLogin.AccessibleDescription = Nothing
         Me.tstxtLogin.AccessibleName = Nothing
         resources.ApplyResources(Me.tstxtLogin, "tstxtLogin")
+        ' Mono gives an empty tool strip text box no width; it keeps the width from the resources.
+        Me.tstxtLogin.TextBox.MinimumSize = Me.tstxtLogin.Size
         Me.tstxtLogin.Name = "tstxtLogin"
         '
         'tslblPassword
@@ -455,6 +448,7 @@ Private Sub InitializeComponent()
         Me.tstxtPassword.AccessibleDescription = Nothing
         Me.tstxtPassword.AccessibleName = Nothing
         resources.ApplyResources(Me.tstxtPassword, "tstxtPassword")
+        Me.tstxtPassword.TextBox.MinimumSize = Me.tstxtPassword.Size
         Me.tstxtPassword.Name = "tstxtPassword"
         '
         'ToolStripSeparator2
@@ -769,10 +763,7 @@ Private Sub InitializeComponent()
         Me.TabPage1.Controls.Add(Me.Label5)
         Me.TabPage1.Controls.Add(Me.Label6)
         Me.TabPage1.Controls.Add(Me.Label7)
-        Me.ErrorProvider1.SetError(Me.TabPage1, resources.GetString("TabPage1.Error"))
         Me.TabPage1.Font = Nothing
-        Me.ErrorProvider1.SetIconAlignment(Me.TabPage1, CType(resources.GetObject("TabPage1.IconAlignment"), System.Windows.Forms.ErrorIconAlignment))
-        Me.ErrorProvider1.SetIconPadding(Me.TabPage1, CType(resources.GetObject("TabPage1.IconPadding"), Integer))
         Me.TabPage1.Name = "TabPage1"
         Me.TabPage1.UseVisualStyleBackColor = True
         '
@@ -818,10 +809,7 @@ Private Sub InitializeComponent()
         Me.TabPage2.Controls.Add(Me.lvwInfo)
         Me.TabPage2.Controls.Add(Me.Label12)
         Me.TabPage2.Controls.Add(Me.Label11)
-        Me.ErrorProvider1.SetError(Me.TabPage2, resources.GetString("TabPage2.Error"))
         Me.TabPage2.Font = Nothing
-        Me.ErrorProvider1.SetIconAlignment(Me.TabPage2, CType(resources.GetObject("TabPage2.IconAlignment"), System.Windows.Forms.ErrorIconAlignment))
-        Me.ErrorProvider1.SetIconPadding(Me.TabPage2, CType(resources.GetObject("TabPage2.IconPadding"), Integer))
         Me.TabPage2.Name = "TabPage2"
         Me.TabPage2.UseVisualStyleBackColor = True
         '
@@ -878,10 +866,7 @@ Private Sub InitializeComponent()
         resources.ApplyResources(Me.TabPage3, "TabPage3")
         Me.TabPage3.BackgroundImage = Nothing
         Me.TabPage3.Controls.Add(Me.lvwSoftware)
-        Me.ErrorProvider1.SetError(Me.TabPage3, resources.GetString("TabPage3.Error"))
         Me.TabPage3.Font = Nothing
-        Me.ErrorProvider1.SetIconAlignment(Me.TabPage3, CType(resources.GetObject("TabPage3.IconAlignment"), System.Windows.Forms.ErrorIconAlignment))
-        Me.ErrorProvider1.SetIconPadding(Me.TabPage3, CType(resources.GetObject("TabPage3.IconPadding"), Integer))
         Me.TabPage3.Name = "TabPage3"
         Me.TabPage3.UseVisualStyleBackColor = True
         '
@@ -918,10 +903,7 @@ Private Sub InitializeComponent()
         Me.TabPage4.Controls.Add(Me.txtSmtpHost)
         Me.TabPage4.Controls.Add(Me.txtTo)
         Me.TabPage4.Controls.Add(Me.txtFrom)
-        Me.ErrorProvider1.SetError(Me.TabPage4, resources.GetString("TabPage4.Error"))
         Me.TabPage4.Font = Nothing
-        Me.ErrorProvider1.SetIconAlignment(Me.TabPage4, CType(resources.GetObject("TabPage4.IconAlignment"), System.Windows.Forms.ErrorIconAlignment))
-        Me.ErrorProvider1.SetIconPadding(Me.TabPage4, CType(resources.GetObject("TabPage4.IconPadding"), Integer))
         Me.TabPage4.Name = "TabPage4"
         Me.TabPage4.UseVisualStyleBackColor = True
         '
